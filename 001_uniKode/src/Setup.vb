@@ -1,0 +1,79 @@
+Imports System.Diagnostics
+
+Public Class Setup
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+#Region "Base Code"
+
+
+    ''' <summary>
+    ''' The strings written here must match the ones Setup_Load compares against. A failed write
+    ''' raises out of this handler before the dialog is hidden.
+    ''' </summary>
+    Private Sub uiLblOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uicmdOk.Click
+        ' Méthode utilisée
+
+        If RadioButtonSendkey.Checked = False Then
+            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Copy-Paste")
+        Else
+            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Send-It")
+        End If
+
+        ' méthode utilisée
+
+        If RadioButtonClick.Checked Then
+            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "Click")
+        Else
+            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "RollOver")
+        End If
+
+
+        ' Ferme la fenêtre de réglage.
+        Me.Visible = False
+    End Sub
+
+
+    ''' <summary>
+    ''' Any stored value other than "Send-It" or "Click", including "" when nothing is stored,
+    ''' selects Copy-Paste or RollOver. This overrides the designer defaults.
+    ''' </summary>
+    Private Sub Setup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Valeur a afficher si modification du réglage par défaut
+        If RegValue_Read(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method") = "Send-It" Then
+            RadioButtonSendkey.Checked = True
+            RadioButtonCopyPaste.Checked = False
+        Else
+            RadioButtonSendkey.Checked = False
+            RadioButtonCopyPaste.Checked = True
+        End If
+
+        If RegValue_Read(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input") = "Click" Then
+            RadioButtonClick.Checked = True
+            RadioButtonRollOver.Checked = False
+        Else
+            RadioButtonClick.Checked = False
+            RadioButtonRollOver.Checked = True
+        End If
+
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Hides without writing. Load runs only once per form instance, so unsaved radio changes stay
+    ''' on screen when the dialog is shown again.
+    ''' </summary>
+    Private Sub uiCmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiCmdcancel.Click
+        Me.Visible = False
+    End Sub
+
+    Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked
+
+        Process.Start("iexplore.exe", "http://dalbetec.example/thai/index.html")
+
+    End Sub
+End Class
