@@ -75,10 +75,10 @@ Partial Public Class MainForm
     Private Sub RegistryStuff()
         ' On first run this writes the defaults and opens the thank-you page. Later runs skip it
         ' because the Installation-4.0 marker is set.
-        If Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Installation-4.0") <> "True" Then
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Installation-4.0", "True")
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Method", "Send-It")
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Input", "Click")
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-4.0") <> "True" Then
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-4.0", "True")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
             Dim theInternetPage As String = "iexplore.exe"
             Dim theUrl As String = "http://www.sample-vendor.example/thai/thankyou-unikode.html"
             System.Diagnostics.Process.Start(theInternetPage, theUrl)
@@ -87,10 +87,10 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub RegVariables()
-        Dim methodValue As String = Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Method")
+        Dim methodValue As String = Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method")
         ' Any value other than "Send-It", including an empty one, selects the paste method.
         If methodValue <> "Send-It" Then MethodSendIt = False Else MethodSendIt = True
-        Dim inputValue As String = Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\samplevendor\uniKode\", "Input")
+        Dim inputValue As String = Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input")
         ' Any value other than "Click" turns on roll-over mode, where hovering over a key sends
         ' it.
         If inputValue <> "Click" Then aKeyFrame.RollOverSensitive = True Else aKeyFrame.RollOverSensitive = False
