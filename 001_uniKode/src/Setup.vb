@@ -33,7 +33,7 @@ Public Class Setup
 
 
         ' Ferme la fenêtre de réglage.
-        Me.Visible = False
+        Me.Close()
     End Sub
 
 
@@ -68,7 +68,7 @@ Public Class Setup
     ''' on screen when the dialog is shown again.
     ''' </summary>
     Private Sub uiCmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiCmdcancel.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked

@@ -26,9 +26,9 @@ Partial Public Class Setup
             RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "RollOver")
         End If
 
-        ' This hides the form instead of closing it, so the instance and its choices survive. Load
-        ' runs only on the first show.
-        Me.Visible = False
+        ' Closing a dialog shown by ShowDialog only hides it, so the instance and its choices
+        ' survive. Load runs only on the first show.
+        Me.Close()
     End Sub
 
     Private Sub Setup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -53,7 +53,7 @@ Partial Public Class Setup
     End Sub
 
     Private Sub uiCmdcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uiCmdcancel.Click
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked
