@@ -71,10 +71,10 @@ Public Class KeyButton
         MyBase.OnPaint(e)
         Dim shown As String = mSymbol
         If mSymbolSpecial <> "" Then shown = mSymbolSpecial
-        Dim layout As New StringFormat(StringFormatFlags.NoClip Or StringFormatFlags.NoWrap)
-        layout.Alignment = StringAlignment.Center
-        layout.LineAlignment = StringAlignment.Center
-        Using brush As New SolidBrush(Me.ForeColor)
+        Using layout As New StringFormat(StringFormatFlags.NoClip Or StringFormatFlags.NoWrap),
+              brush As New SolidBrush(Me.ForeColor)
+            layout.Alignment = StringAlignment.Center
+            layout.LineAlignment = StringAlignment.Center
             e.Graphics.DrawString(shown, If(mSymbolFont, Me.Font), brush, Me.ClientRectangle, layout)
         End Using
     End Sub
