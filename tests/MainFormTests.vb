@@ -44,24 +44,37 @@ Public Class MainFormTests
     <Fact>
     Public Sub LetterGoesByClipboardOnlyWithCopyPaste()
         UiTest.Fresh(RegKey)
-        Using form As MainForm = ShowMainForm()
-            ' The mouse over the window and its activation reach the user32 calls.
-            UiTest.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
-            UiTest.Raise(form, "OnActivated", EventArgs.Empty)
-            Clipboard.SetDataObject("-")
-            Key(form, "KeyButton1").PerformClick()
-            Assert.Equal("-", Clipboard.GetText())
-        End Using
-        UiTest.SetSetting(RegKey, "Method", "Copy-Paste")
-        Using form As MainForm = ShowMainForm()
-            Key(form, "KeyButton1").PerformClick()
-            Assert.Equal("ก", Clipboard.GetText())
-            ' Enter, Space and Back still go as keys.
-            For Each label As String In {"uiLblButEnter", "uiLblButSpace", "uiLblButBack"}
-                UiTest.Click(form.Controls(label))
-            Next
-            Assert.Equal("ก", Clipboard.GetText())
-        End Using
+        ' The SendKeys stand-in writes each call to standard error.
+        Dim sent As New IO.StringWriter
+        Dim standardError As IO.TextWriter = Console.Error
+        Console.SetError(sent)
+        Try
+            Using form As MainForm = ShowMainForm()
+                ' The mouse over the window and its activation reach the user32 calls.
+                UiTest.Raise(form, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+                UiTest.Raise(form, "OnActivated", EventArgs.Empty)
+                Clipboard.SetDataObject("-")
+                Key(form, "KeyButton1").PerformClick()
+                Key(form, "KeyButton46").PerformClick()
+                UiTest.Click(form.Controls("uiLblButEnter"))
+                Assert.Equal("-", Clipboard.GetText())
+            End Using
+            Assert.Equal({"SendKeys: ก", "SendKeys: ั", "SendKeys: {Enter}"}, sent.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries))
+            sent.GetStringBuilder().Clear()
+            UiTest.SetSetting(RegKey, "Method", "Copy-Paste")
+            Using form As MainForm = ShowMainForm()
+                Key(form, "KeyButton1").PerformClick()
+                Assert.Equal("ก", Clipboard.GetText())
+                ' Enter, Space and Back still go as keys.
+                For Each label As String In {"uiLblButEnter", "uiLblButSpace", "uiLblButBack"}
+                    UiTest.Click(form.Controls(label))
+                Next
+                Assert.Equal("ก", Clipboard.GetText())
+            End Using
+            Assert.Equal({"SendKeys: {Enter}", "SendKeys:  ", "SendKeys: {BackSpace}"}, sent.ToString().Split({Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries))
+        Finally
+            Console.SetError(standardError)
+        End Try
     End Sub
 
     <Fact>
