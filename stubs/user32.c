@@ -9,9 +9,9 @@ int32_t GetForegroundWindow(void) { return 0; }
 
 int32_t SetForegroundWindow(int32_t hWnd) { return 0; }
 
-int64_t BringWindowToTop(int64_t hWnd) { return 0; }
+int32_t BringWindowToTop(int32_t hWnd) { return 0; }
 
-int64_t keybd_event(uint8_t bVk, uint8_t bScan, int64_t dwFlags, int64_t dwExtraInfo)
+int32_t keybd_event(uint8_t bVk, uint8_t bScan, int32_t dwFlags, int32_t dwExtraInfo)
 {
     fprintf(stderr, "keybd_event: key %u %s\n", bVk, (dwFlags & 2) ? "up" : "down");
     return 0;

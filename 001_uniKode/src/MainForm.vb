@@ -3,10 +3,10 @@ Imports Microsoft.VisualBasic.Compatibility
 
 Partial Public Class MainForm
 
-    Private Declare Function BringWindowToTop Lib "user32" (ByVal hWnd As Long) As Long
+    Private Declare Function BringWindowToTop Lib "user32" (ByVal hWnd As Int32) As Int32
     Private Declare Function GetForegroundWindow Lib "user32" () As Int32
     Private Declare Function SetForegroundWindow Lib "user32" (ByVal hWnd As Int32) As Int32
-    Public Declare Function keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long) As Long
+    Public Declare Function keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Int32, ByVal dwExtraInfo As Int32) As Int32
 
     Const WS_EX_NOACTIVATE = &H8000000
     Const WM_MOVING = &H216

@@ -12,7 +12,7 @@ Public Class MainForm
     Dim PriorHwnd As Integer
 
     <DllImport("user32.dll", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Private Shared Function BringWindowToTop(ByVal hWnd As Long) As Long
+    Private Shared Function BringWindowToTop(ByVal hWnd As Integer) As Integer
     End Function
     <DllImport("user32.dll", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
     Private Shared Function GetForegroundWindow() As Integer
@@ -21,7 +21,7 @@ Public Class MainForm
     Private Shared Function SetForegroundWindow(ByVal hWnd As Integer) As Integer
     End Function
     <DllImport("user32.dll", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Public Shared Function keybd_event(ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long) As Long
+    Public Shared Function keybd_event(ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer) As Integer
     End Function
 
     Private Structure RECT

@@ -86,7 +86,7 @@ Public Class MainForm
 #Region " Get prior hwnd "
     Private Declare Function SetForegroundWindow Lib "user32" (ByVal hWnd As Integer) As Integer
     Private Declare Function GetForegroundWindow Lib "user32" Alias "GetForegroundWindow" () As Integer
-    Private Declare Function BringWindowToTop Lib "user32" (ByVal hWnd As Long) As Long
+    Private Declare Function BringWindowToTop Lib "user32" (ByVal hWnd As Integer) As Integer
     Private PriorHwnd As Integer
     Private Sub GetPriorHwnd(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove, aKeyFrame.MouseMove
         Dim curr As Integer
@@ -133,7 +133,7 @@ Public Class MainForm
     End Sub
 #End Region
 #Region " Send Key "
-    Public Declare Function keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long) As Long
+    Public Declare Function keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer) As Integer
     Private Const KEYEVENTF_KEYUP As Integer = &H2
     Private Const VK_CONTROL As Integer = &H11
     Private Const VK_V As Integer = &H56
