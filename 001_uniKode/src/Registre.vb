@@ -17,7 +17,7 @@ Friend Module Registre
                     X = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Key)
             End Select
 
-            RegValue_Read = X.GetValue(ValueName).ToString
+            RegValue_Read = X.GetValue(ValueName, "").ToString
             X.Close()
         Catch
 
@@ -38,6 +38,7 @@ Friend Module Registre
         ' The value is always written as a string, matching what RegValue_Read returns. Errors are
         ' not caught here and reach the caller.
         X.SetValue(ValueName.ToString, Valeur.ToString)
+        X.Close()
     End Sub
 End Module
 

@@ -17,8 +17,8 @@ Module Registre
                 Case RegRoot.HKCR : RegKey = Registry.CurrentUser.OpenSubKey(Key)
                 Case RegRoot.HKLM : RegKey = Registry.LocalMachine.OpenSubKey(Key)
             End Select
-            ' A missing key or value makes this line throw, and the catch turns that into "".
-            RegValue_Read = RegKey.GetValue(ValueName).ToString
+            ' A missing key makes this line throw, and the catch turns that into "".
+            RegValue_Read = RegKey.GetValue(ValueName, "").ToString
             RegKey.Close()
         Catch ex As Exception : RegValue_Read = ""
         End Try
@@ -35,5 +35,6 @@ Module Registre
             Case RegRoot.HKLM : RegKey = Registry.LocalMachine.CreateSubKey(Key)
         End Select
         RegKey.SetValue(ValueName.ToString, Valeur.ToString)
+        RegKey.Close()
     End Sub
 End Module
