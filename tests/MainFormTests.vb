@@ -131,6 +131,32 @@ Public Class MainFormTests
         Using form As MainForm = ShowMainForm()
             UiTest.Raise(Key(form, "KeyButton2"), "OnMouseEnter", EventArgs.Empty)
             Assert.Equal("ข", Clipboard.GetText())
+
+            ' A standard user may not write the settings: OK says so, and the keyboard goes on.
+            Dim failure As Exception = Nothing, told As Form = Nothing
+            UiTest.Deny(RegKey)
+            Using choosing As Timer = UiTest.OnDialog(Of Setup)(
+                Sub(setup)
+                    Using telling As Timer = UiTest.OnDialog(Of Form)(
+                        Sub(message)
+                            told = message
+                            message.Close()
+                        End Sub)
+                        Try
+                            UiTest.Find(Of Button)(setup, "uicmdOk").PerformClick()
+                        Catch ex As Exception
+                            failure = ex
+                            setup.Close()
+                        End Try
+                    End Using
+                End Sub)
+                UiTest.Click(form.Controls("uiLblSetup"))
+            End Using
+            UiTest.Fresh(RegKey)
+            Assert.Null(failure)
+            Assert.NotNull(told)
+            Assert.IsNotType(Of Setup)(told)
+            Assert.True(form.Enabled, "The keyboard takes input again once Setup is gone.")
         End Using
     End Sub
 End Class

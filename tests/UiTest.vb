@@ -24,9 +24,23 @@ Public Module UiTest
 
     ''' <summary>Starts from nothing: no settings under the key and no page opened.</summary>
     Public Sub Fresh(ByVal RegKey As String)
+        If File.Exists(KeyFolder(RegKey)) Then File.Delete(KeyFolder(RegKey))
         Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(RegKey, False)
         File.Delete(BrowserLog)
     End Sub
+
+    ''' <summary>
+    ''' Makes the key one that can't be written, as HKEY_LOCAL_MACHINE is for a standard user: a file
+    ''' stands where Mono keeps the key. Fresh takes it away.
+    ''' </summary>
+    Public Sub Deny(ByVal RegKey As String)
+        Fresh(RegKey)
+        File.WriteAllText(KeyFolder(RegKey), "")
+    End Sub
+
+    Private Function KeyFolder(ByVal RegKey As String) As String
+        Return Path.Combine(Folder, "registry", "LocalMachine", RegKey.ToLower().Replace("\"c, "/"c).TrimEnd("/"c))
+    End Function
 
     Public Function Setting(ByVal RegKey As String, ByVal Name As String) As String
         Using key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(RegKey)
@@ -73,13 +87,14 @@ Public Module UiTest
     End Function
 
     ''' <summary>
-    ''' Runs Action on the first dialog of type T that the code under test shows. The caller disposes
-    ''' the timer that waits for it, so that a dialog that never came is not waited for any longer.
+    ''' Runs Action on the first dialog of type T that the code under test shows, the newest when
+    ''' several are open. The caller disposes the timer that waits for it, so that a dialog that
+    ''' never came is not waited for any longer.
     ''' </summary>
     Public Function OnDialog(Of T As Form)(ByVal Action As Action(Of T)) As Timer
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
+                                   For Each open As Form In Application.OpenForms.Cast(Of Form)().Reverse()
                                        If TypeOf open Is T AndAlso open.Visible Then
                                            timer.Dispose()
                                            Action(CType(open, T))

@@ -12,24 +12,29 @@ Public Class Setup
 
     ''' <summary>
     ''' The strings written here must match the ones Setup_Load compares against. A failed write
-    ''' raises out of this handler before the dialog is hidden.
+    ''' is told in a message box before the dialog closes.
     ''' </summary>
     Private Sub uiLblOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uicmdOk.Click
         ' Méthode utilisée
 
-        If RadioButtonSendkey.Checked = False Then
-            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Copy-Paste")
-        Else
-            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Send-It")
-        End If
+        Try
+            If RadioButtonSendkey.Checked = False Then
+                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Copy-Paste")
+            Else
+                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Send-It")
+            End If
 
-        ' méthode utilisée
+            ' méthode utilisée
 
-        If RadioButtonClick.Checked Then
-            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "Click")
-        Else
-            RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "RollOver")
-        End If
+            If RadioButtonClick.Checked Then
+                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "Click")
+            Else
+                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "RollOver")
+            End If
+        Catch ex As Exception
+            ' A standard user may not write the machine's settings: tell it instead of stopping.
+            MsgBox("The settings could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
 
         ' Ferme la fenêtre de réglage.

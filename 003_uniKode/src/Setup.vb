@@ -14,17 +14,22 @@ Partial Public Class Setup
 
     Private Sub uiLblOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uicmdOk.Click
         ' Any state other than Send-It being checked is saved as Copy-Paste.
-        If RadioButtonSendkey.Checked = False Then
-            RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Copy-Paste")
-        Else
-            RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
-        End If
+        Try
+            If RadioButtonSendkey.Checked = False Then
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Copy-Paste")
+            Else
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
+            End If
 
-        If RadioButtonClick.Checked = True Then
-            RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
-        Else
-            RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "RollOver")
-        End If
+            If RadioButtonClick.Checked = True Then
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
+            Else
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "RollOver")
+            End If
+        Catch ex As Exception
+            ' A standard user may not write the machine's settings: tell it instead of stopping.
+            MsgBox("The settings could not be saved: " & ex.Message, MsgBoxStyle.Exclamation)
+        End Try
 
         ' Closing a dialog shown by ShowDialog only hides it, so the instance and its choices
         ' survive. Load runs only on the first show.
