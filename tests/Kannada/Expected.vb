@@ -1,4 +1,4 @@
-''' <summary>What the Kannada program (003) stores and opens.</summary>
+''' <summary>What the Kannada program (uniKode/Kannada) stores and opens.</summary>
 Module Expected
     Public Const RegKey As String = "SOFTWARE\solmeza\uniKode for Kannada\"
     Public Const Installed As String = "Installation-0.9"

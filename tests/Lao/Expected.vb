@@ -1,4 +1,4 @@
-''' <summary>What the Lao program (004) stores and opens.</summary>
+''' <summary>What the Lao program (uniKode/Lao) stores and opens.</summary>
 Module Expected
     Public Const RegKey As String = "SOFTWARE\solmeza\uniKode for Lao\"
     Public Const Installed As String = "Installation-1.01"

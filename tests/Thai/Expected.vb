@@ -1,4 +1,4 @@
-''' <summary>What the Thai program (001) stores and opens.</summary>
+''' <summary>What the Thai program (uniKode/Thai) stores and opens.</summary>
 Module Expected
     Public Const RegKey As String = "SOFTWARE\dalbetec\uniKode\"
     Public Const Installed As String = "Installation-4.0"
