@@ -32,8 +32,6 @@ Public Class MainForm
         Get
             ' WS_EX_NOACTIVATE stops a click on the keyboard from taking focus away from the
             ' target window, so the keystrokes reach that window instead of this form.
-            Const WS_EX_NOACTIVATE As Integer = &H8000000
-
             Dim cp As CreateParams = MyBase.CreateParams
             cp.ExStyle = cp.ExStyle Or WS_EX_NOACTIVATE
             Return cp
@@ -81,10 +79,10 @@ Public Class MainForm
     Private Sub RegistryStuff()
         ' Any value other than "True", including an absent one, counts as a first run. The
         ' defaults are written and the thank-you page is opened once.
-        If Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Installation-0.9") <> "True" Then
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Installation-0.9", "True")
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Method", "Send-It")
-            Registre.RegValue_Set(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Input", "Click")
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-0.9") <> "True" Then
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-0.9", "True")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
             System.Diagnostics.Process.Start("iexplore.exe", "http://software.example/kannada/thankyou_unikode_kannada.html")
         End If
         RegVariables()
@@ -93,11 +91,11 @@ Public Class MainForm
     Private Sub RegVariables()
         ' Any value other than "Send-It" selects clipboard paste, and any value other than "Click"
         ' selects hover input.
-        If Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Method") <> "Send-It" Then
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method") <> "Send-It" Then
             MethodSendIt = False
         Else : MethodSendIt = True
         End If
-        If Registre.RegValue_Read(RegRoot.HKLM, "SOFTWARE\solmeza\uniKode for Kannada\", "Input") <> "Click" Then
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input") <> "Click" Then
             aKeyFrame.RollOverSensitive = True
         Else : aKeyFrame.RollOverSensitive = False
         End If
@@ -118,7 +116,7 @@ Public Class MainForm
     Private Sub uiLbl_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uiLblQuestion.Click, uiLblButSpace.Click, uiLblButEnter.Click, uiLblButBack.Click, uiLblKomaDot.Click, uiLblKoma.Click, uiDotExclam.Click, uiLblDot.Click, uiLbl2Dot.Click
         ' In hover mode the key was already sent on hover, so a click is ignored to avoid typing
         ' it twice.
-        If Not aKeyFrame.RollOverSensitive Then MySendKey(CStr(sender.text))
+        If Not aKeyFrame.RollOverSensitive Then MySendKey(sender.text)
     End Sub
 
     Private Sub NewButt_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles uiLblQuestion.MouseDown, uiLblButSpace.MouseDown, uiLblButEnter.MouseDown, uiLblButBack.MouseDown, uiLblKomaDot.MouseDown, uiLblKoma.MouseDown, uiDotExclam.MouseDown, uiLblDot.MouseDown, uiLbl2Dot.MouseDown
@@ -136,7 +134,7 @@ Public Class MainForm
     Private Sub NewButt_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles uiLblQuestion.MouseHover, uiLblButSpace.MouseHover, uiLblButEnter.MouseHover, uiLblButBack.MouseHover, uiLblKomaDot.MouseHover, uiLblKoma.MouseHover, uiDotExclam.MouseHover, uiLblDot.MouseHover, uiLbl2Dot.MouseHover
         If aKeyFrame.RollOverSensitive Then
             sender.BackColor = Color.Azure
-            MySendKey(CStr(sender.text))
+            MySendKey(sender.text)
         End If
     End Sub
 

@@ -57,27 +57,25 @@ Public Class MainForm
         RegistryStuff()
     End Sub
     Private Sub RegistryStuff()
-        Const strSoftRoot As String = "SOFTWARE\solmeza\uniKode for Lao\"
         ' This runs only on first start. It writes the defaults to HKLM, which are keystroke mode
         ' with click input.
-        If Registre.RegValue_Read(RegRoot.HKLM, strSoftRoot, "Installation-1.01") <> "True" Then
-            Registre.RegValue_Set(RegRoot.HKLM, strSoftRoot, "Installation-1.01", "True")
-            Registre.RegValue_Set(RegRoot.HKLM, strSoftRoot, "Method", "Send-It")
-            Registre.RegValue_Set(RegRoot.HKLM, strSoftRoot, "Input", "Click")
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-1.01") <> "True" Then
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-1.01", "True")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
+            Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
             Process.Start("iexplore.exe", "http://solmeza.example/lao/thankyou_unikode_lao.html")
         End If
         RegVariables()
     End Sub
     Private Sub RegVariables()
-        Const strSoftRoot As String = "SOFTWARE\solmeza\uniKode for Lao\"
         ' Any value except "Send-It", including a missing one, selects clipboard paste mode.
-        If Registre.RegValue_Read(RegRoot.HKLM, strSoftRoot, "Method") <> "Send-It" Then
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method") <> "Send-It" Then
             MethodSendIt = False
         Else
             MethodSendIt = True
         End If
         ' Any value except "Click", including a missing one, makes keys fire on hover.
-        If Registre.RegValue_Read(RegRoot.HKLM, strSoftRoot, "Input") <> "Click" Then
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input") <> "Click" Then
             aKeyFrame.RollOverSensitive = True
         Else
             aKeyFrame.RollOverSensitive = False
@@ -185,6 +183,6 @@ Public Class MainForm
 
 
     Private Sub LinkLabelVersion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelVersion.LinkClicked
-        Process.Start("iexplore.exe", "http://solmeza.example/lao")
+        Process.Start("iexplore.exe", WebPageLink)
     End Sub
 End Class

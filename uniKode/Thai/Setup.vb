@@ -19,17 +19,17 @@ Public Class Setup
 
         Try
             If RadioButtonSendkey.Checked = False Then
-                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Copy-Paste")
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Copy-Paste")
             Else
-                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method", "Send-It")
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
             End If
 
             ' méthode utilisée
 
             If RadioButtonClick.Checked Then
-                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "Click")
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
             Else
-                RegValue_Set(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input", "RollOver")
+                RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "RollOver")
             End If
         Catch ex As Exception
             ' A standard user may not write the machine's settings: tell it instead of stopping.
@@ -48,7 +48,7 @@ Public Class Setup
     ''' </summary>
     Private Sub Setup_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Valeur a afficher si modification du réglage par défaut
-        If RegValue_Read(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Method") = "Send-It" Then
+        If RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method") = "Send-It" Then
             RadioButtonSendkey.Checked = True
             RadioButtonCopyPaste.Checked = False
         Else
@@ -56,7 +56,7 @@ Public Class Setup
             RadioButtonCopyPaste.Checked = True
         End If
 
-        If RegValue_Read(RegRoot.HKLM, "SOFTWARE\dalbetec\uniKode\", "Input") = "Click" Then
+        If RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input") = "Click" Then
             RadioButtonClick.Checked = True
             RadioButtonRollOver.Checked = False
         Else
@@ -78,7 +78,7 @@ Public Class Setup
 
     Private Sub LinkLabelWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelWebsite.LinkClicked
 
-        Process.Start("iexplore.exe", "http://dalbetec.example/thai/index.html")
+        Process.Start("iexplore.exe", WebPageLink)
 
     End Sub
 End Class

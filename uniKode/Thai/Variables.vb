@@ -1,6 +1,6 @@
 ''' <summary>
-''' RegKey_ThisSoftware holds the same key path that Setup passes as a literal. The two must be kept
-''' identical.
+''' RegKey_ThisSoftware is the registry key under which MainForm and Setup read and write their
+''' values.
 ''' </summary>
 Friend Module Variables
     'Variables publiques 
