@@ -34,7 +34,7 @@ Module Registre
             Case RegRoot.HKCR : RegKey = Registry.CurrentUser.CreateSubKey(Key)
             Case RegRoot.HKLM : RegKey = Registry.LocalMachine.CreateSubKey(Key)
         End Select
-        RegKey.SetValue(ValueName.ToString, Valeur.ToString)
+        RegKey.SetValue(ValueName, Valeur)
         RegKey.Close()
     End Sub
 End Module

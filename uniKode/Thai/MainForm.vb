@@ -63,9 +63,7 @@ Partial Public Class MainForm
         BringWindowToTop(PriorHwnd)
     End Sub
     Private Sub uiLblInternet_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim theInternetPage As String = "iexplore.exe"
-        Dim theUrl As String = "http://www.sample-vendor.example/thai/index.html"
-        System.Diagnostics.Process.Start(theInternetPage, theUrl)
+        System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/index.html")
     End Sub
 
     Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -79,21 +77,17 @@ Partial Public Class MainForm
             Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Installation-4.0", "True")
             Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Method", "Send-It")
             Registre.RegValue_Set(RegRoot.HKLM, RegKey_ThisSoftware, "Input", "Click")
-            Dim theInternetPage As String = "iexplore.exe"
-            Dim theUrl As String = "http://www.sample-vendor.example/thai/thankyou-unikode.html"
-            System.Diagnostics.Process.Start(theInternetPage, theUrl)
+            System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/thankyou-unikode.html")
         End If
         RegVariables()
     End Sub
 
     Private Sub RegVariables()
-        Dim methodValue As String = Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method")
         ' Any value other than "Send-It", including an empty one, selects the paste method.
-        If methodValue <> "Send-It" Then MethodSendIt = False Else MethodSendIt = True
-        Dim inputValue As String = Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input")
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Method") <> "Send-It" Then MethodSendIt = False Else MethodSendIt = True
         ' Any value other than "Click" turns on roll-over mode, where hovering over a key sends
         ' it.
-        If inputValue <> "Click" Then aKeyFrame.RollOverSensitive = True Else aKeyFrame.RollOverSensitive = False
+        If Registre.RegValue_Read(RegRoot.HKLM, RegKey_ThisSoftware, "Input") <> "Click" Then aKeyFrame.RollOverSensitive = True Else aKeyFrame.RollOverSensitive = False
     End Sub
 
     ''' <summary>
@@ -204,26 +198,18 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub LinkLabelVersion_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelVersion.LinkClicked
-        Dim theInternetPage As String = "iexplore.exe"
-        Dim theUrl As String = "http://www.sample-vendor.example/thai/index.html"
-        System.Diagnostics.Process.Start(theInternetPage, theUrl)
+        System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/index.html")
     End Sub
 
     Private Sub LinkLabelTV_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelTV.LinkClicked
-        Dim theInternetPage As String = "iexplore.exe"
-        Dim theUrl As String = "http://www.sample-vendor.example/thai/thai-tv.html"
-        System.Diagnostics.Process.Start(theInternetPage, theUrl)
+        System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/thai-tv.html")
     End Sub
 
     Private Sub LinkLabelNewsPaper_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelNewsPaper.LinkClicked
-        Dim theInternetPage As String = "iexplore.exe"
-        Dim theUrl As String = "http://www.sample-vendor.example/thai/thai-news.html"
-        System.Diagnostics.Process.Start(theInternetPage, theUrl)
+        System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/thai-news.html")
     End Sub
 
     Private Sub LinkLabelRadio_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelRadio.LinkClicked
-        Dim theInternetPage As String = "iexplore.exe"
-        Dim theUrl As String = "http://www.sample-vendor.example/thai/thai-radio.html"
-        System.Diagnostics.Process.Start(theInternetPage, theUrl)
+        System.Diagnostics.Process.Start("iexplore.exe", "http://www.sample-vendor.example/thai/thai-radio.html")
     End Sub
 End Class

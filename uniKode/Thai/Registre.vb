@@ -7,18 +7,18 @@ Friend Module Registre
     ''' of raising, so callers treat "" as not set.
     ''' </summary>
     Public Function RegValue_Read(ByVal Racine As RegRoot, ByVal Key As String, ByVal ValueName As String) As String
-        Dim X As Microsoft.Win32.RegistryKey
+        Dim RegKey As Microsoft.Win32.RegistryKey
 
         Try
             Select Case Racine
                 Case RegRoot.HKCR
-                    X = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Key)
+                    RegKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(Key)
                 Case RegRoot.HKLM
-                    X = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Key)
+                    RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Key)
             End Select
 
-            RegValue_Read = X.GetValue(ValueName, "").ToString
-            X.Close()
+            RegValue_Read = RegKey.GetValue(ValueName, "").ToString
+            RegKey.Close()
         Catch
 
             RegValue_Read = ""
@@ -27,18 +27,18 @@ Friend Module Registre
     End Function
 
     Public Sub RegValue_Set(ByVal Racine As RegRoot, ByVal Key As String, ByVal ValueName As String, ByVal Valeur As String)
-        Dim X As Microsoft.Win32.RegistryKey
+        Dim RegKey As Microsoft.Win32.RegistryKey
 
         Select Case Racine
             Case RegRoot.HKCR
-                X = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Key)
+                RegKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Key)
             Case RegRoot.HKLM
-                X = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(Key)
+                RegKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(Key)
         End Select
         ' The value is always written as a string, matching what RegValue_Read returns. Errors are
         ' not caught here and reach the caller.
-        X.SetValue(ValueName.ToString, Valeur.ToString)
-        X.Close()
+        RegKey.SetValue(ValueName, Valeur)
+        RegKey.Close()
     End Sub
 End Module
 
